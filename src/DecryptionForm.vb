@@ -1,0 +1,48 @@
+Imports System.IO
+Public Class DecryptionForm
+
+    Sub WriteAllText(ByVal file As String, ByVal text As String, ByVal append As Boolean)
+
+    End Sub
+    Dim FileReader As String 'This variable will hold our file.
+    Private Sub DecryptionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ConvertCode.Text = Asc(MainMenu.UsernameInput.Text) + Asc(MainMenu.PasswordInput.Text)
+    End Sub
+
+    Private Sub BrowseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
+        DecryptionBrowseDialogue.Title = "Please Select a File"
+        DecryptionBrowseDialogue.InitialDirectory = "C:"
+        DecryptionBrowseDialogue.ShowDialog()
+    End Sub
+
+    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles DecryptionBrowseDialogue.FileOk
+        Location.Text = DecryptionBrowseDialogue.FileName.ToString
+        FileReader = My.Computer.FileSystem.ReadAllText(Location.Text)
+    End Sub
+
+    Private Sub DecryptButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptButton.Click
+        If Location.Text = "" Then
+            MsgBox("Please select a file and try again.", MsgBoxStyle.Critical, "ERROR")
+            Exit Sub
+        End If
+        'decryption
+        Dim Code As Integer
+        Code = Val(ConvertCode.Text)
+        Dim OfferValue As Integer
+        Dim DecVal As Integer
+        Dim OfferLetter As String 'Variables
+        Dim A As Integer
+        Dim L As Integer = Len(FileReader)
+        For A = 1 To L 'Perform decryption on each letter
+            OfferValue = Asc(Mid(FileReader, A, 1)) 'Convert letter to ASCII value
+            DecVal = OfferValue + 115 - Code 'Perform decryption
+            OfferLetter = Chr(DecVal) 'Convert the number back into a letter
+            Mid(FileReader, A, 1) = OfferLetter 'Change letter in original file
+
+        Next A 'Decrypt the next letter
+        My.Computer.FileSystem.WriteAllText(Location.Text, FileReader, False)
+        MsgBox("File decrypted sucessfully!", MsgBoxStyle.OkOnly, "Decryption Status")
+        Me.Hide()
+        MainMenu.Show()
+    End Sub
+End Class

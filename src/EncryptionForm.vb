@@ -1,0 +1,51 @@
+Imports System.IO
+Public Class EncryptionForm
+
+    Sub WriteAllText(ByVal file As String, ByVal text As String, ByVal append As Boolean)
+
+    End Sub
+
+    Private Sub EncryptionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ConvertCode.Text = Asc(MainMenu.UsernameInput.Text) + Asc(MainMenu.PasswordInput.Text) 'take ASCII and convert.
+    End Sub
+
+    Private Sub BrowseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
+        EncryptionBrowseDialogue.Title = "Please Select a File"
+        EncryptionBrowseDialogue.InitialDirectory = "C:"
+        EncryptionBrowseDialogue.ShowDialog()
+    End Sub
+    Dim FileReader As String 'This variable will hold our file.
+    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles EncryptionBrowseDialogue.FileOk
+
+        'reader
+        Location.Text = EncryptionBrowseDialogue.FileName.ToString
+        FileReader = My.Computer.FileSystem.ReadAllText(Location.Text)
+    End Sub
+
+
+    Private Sub EncryptButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncryptButton.Click
+        If Location.Text = "" Then
+            MsgBox("Please select a file and try again.", MsgBoxStyle.Critical, "ERROR")
+            Exit Sub
+        End If
+        'encyrption
+        Dim Code As Integer
+        Code = Val(ConvertCode.Text)
+        Dim offervalue As Integer
+        Dim EncVal As Integer
+        Dim OfferLetter As String 'Variables
+        Dim A As Integer
+        Dim L As Integer = Len(FileReader)
+        For A = 1 To L 'Perform encryption on each letter
+            offervalue = Asc(Mid(FileReader, A, 1)) 'Convert letter to ASCII value
+            EncVal = Code + offervalue - 115 'Perform encryption
+            OfferLetter = Chr(EncVal) 'Convert the number back into a letter
+            Mid(FileReader, A, 1) = OfferLetter 'Change letter in original file
+
+        Next A 'Encrypt the next letter
+        My.Computer.FileSystem.WriteAllText(Location.Text, FileReader, False)
+        MsgBox("File encrypted sucessfully!", MsgBoxStyle.OkOnly, "Encryption Status")
+        Me.Hide()
+        MainMenu.Show()
+    End Sub
+End Class
