@@ -64,7 +64,7 @@ Public Class FormsTests
     Public Sub EmptyPasswordOpensNoMenu()
         Assert.Equal("ERROR", ClickOnMainMenu(Forms.MainMenu.EncryptButton, "user", ""))
         Assert.True(Forms.MainMenu.Visible)
-        Assert.DoesNotContain(Forms.EncryptionForm, Application.OpenForms.Cast(Of Form))
+        Assert.False(Forms.EncryptionForm.Visible)
     End Sub
 
     <Fact>
