@@ -5,7 +5,7 @@ Public Class DecryptionForm
 
     End Sub
     Dim FileReader As String 'This variable will hold our file.
-    Private Sub DecryptionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DecryptionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         ConvertCode.Text = Asc(MainMenu.UsernameInput.Text) + Asc(MainMenu.PasswordInput.Text)
     End Sub
 

@@ -5,7 +5,7 @@ Public Class EncryptionForm
 
     End Sub
 
-    Private Sub EncryptionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub EncryptionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         ConvertCode.Text = Asc(MainMenu.UsernameInput.Text) + Asc(MainMenu.PasswordInput.Text) 'take ASCII and convert.
     End Sub
 

@@ -99,9 +99,20 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Public Sub KeyFollowsTheInputsOnTheNextVisit()
+        ClickOnMainMenu(Forms.MainMenu.EncryptButton, "Bob", "5ecret")
+        Choose(Forms.EncryptionForm.EncryptionBrowseDialogue, "Hi")
+        ClickAndAnswer(Forms.EncryptionForm.EncryptButton)
+        ClickOnMainMenu(Forms.MainMenu.EncryptButton, "Bob", "7")
+        Choose(Forms.EncryptionForm.EncryptionBrowseDialogue, "Hi")
+        ClickAndAnswer(Forms.EncryptionForm.EncryptButton)
+        Assert.Equal(Shifted("Hi", AscW("B") + AscW("7") - 115), File.ReadAllText(TextFile))
+    End Sub
+
+    <Fact>
     Public Sub DecryptGivesTheOriginalTextBack()
         ClickOnMainMenu(Forms.MainMenu.DecryptButton, "Bob", "5ecret")
-        Choose(Forms.DecryptionForm.DecryptionBrowseDialogue, Shifted("Hi" & vbCrLf & "you", 4))
+        Choose(Forms.DecryptionForm.DecryptionBrowseDialogue, Shifted("Hi" & vbCrLf & "you", AscW("B") + AscW("5") - 115))
         Assert.Equal("Decryption Status", ClickAndAnswer(Forms.DecryptionForm.DecryptButton))
         Assert.Equal("Hi" & vbCrLf & "you", File.ReadAllText(TextFile))
         Assert.True(Forms.MainMenu.Visible)
