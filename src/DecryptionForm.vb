@@ -21,10 +21,11 @@ Public Class DecryptionForm
     End Sub
 
     Private Sub DecryptButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptButton.Click
-        If Location.Text = "" Then
+        If Location.Text = "" Or Not File.Exists(Location.Text) Then
             MsgBox("Please select a file and try again.", MsgBoxStyle.Critical, "ERROR")
             Exit Sub
         End If
+        FileReader = My.Computer.FileSystem.ReadAllText(Location.Text) 'read the file that File Path names, browsed or typed
         'decryption
         Dim Code As Integer
         Code = Val(ConvertCode.Text)
@@ -35,7 +36,7 @@ Public Class DecryptionForm
         Dim L As Integer = Len(FileReader)
         For A = 1 To L 'Perform decryption on each letter
             OfferValue = Asc(Mid(FileReader, A, 1)) 'Convert letter to ASCII value
-            DecVal = OfferValue + 115 - Code 'Perform decryption
+            DecVal = ((OfferValue + 115 - Code) Mod 256 + 256) Mod 256 'Perform decryption, wrapping round within 0 to 255
             OfferLetter = Chr(DecVal) 'Convert the number back into a letter
             Mid(FileReader, A, 1) = OfferLetter 'Change letter in original file
 

@@ -24,10 +24,11 @@ Public Class EncryptionForm
 
 
     Private Sub EncryptButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncryptButton.Click
-        If Location.Text = "" Then
+        If Location.Text = "" Or Not File.Exists(Location.Text) Then
             MsgBox("Please select a file and try again.", MsgBoxStyle.Critical, "ERROR")
             Exit Sub
         End If
+        FileReader = My.Computer.FileSystem.ReadAllText(Location.Text) 'read the file that File Path names, browsed or typed
         'encyrption
         Dim Code As Integer
         Code = Val(ConvertCode.Text)
@@ -38,7 +39,7 @@ Public Class EncryptionForm
         Dim L As Integer = Len(FileReader)
         For A = 1 To L 'Perform encryption on each letter
             offervalue = Asc(Mid(FileReader, A, 1)) 'Convert letter to ASCII value
-            EncVal = Code + offervalue - 115 'Perform encryption
+            EncVal = ((Code + offervalue - 115) Mod 256 + 256) Mod 256 'Perform encryption, wrapping round within 0 to 255
             OfferLetter = Chr(EncVal) 'Convert the number back into a letter
             Mid(FileReader, A, 1) = OfferLetter 'Change letter in original file
 

@@ -34,7 +34,7 @@ Public Class FormsTests
     End Sub
 
     Private Shared Function Shifted(ByVal text As String, ByVal shift As Integer) As String
-        Return String.Concat(text.Select(Function(c) ChrW(AscW(c) + shift)))
+        Return String.Concat(text.Select(Function(c) ChrW((AscW(c) + shift + 256) Mod 256)))
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -82,11 +82,12 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub EncryptShiftsEveryCharacterAndReturnsToTheMainMenu()
+    Public Sub EncryptShiftsEveryCharacterOfTheTypedFileAndReturnsToTheMainMenu()
         ClickOnMainMenu(Forms.MainMenu.EncryptButton, "Bob", "5ecret")
-        Choose(Forms.EncryptionForm.EncryptionBrowseDialogue, "Hi" & vbCrLf & "you")
+        File.WriteAllText(TextFile, "Hi" & vbCrLf & "you" & ChrW(255))
+        Forms.EncryptionForm.Location.Text = TextFile
         Assert.Equal("Encryption Status", ClickAndAnswer(Forms.EncryptionForm.EncryptButton))
-        Assert.Equal(Shifted("Hi" & vbCrLf & "you", AscW("B") + AscW("5") - 115), File.ReadAllText(TextFile))
+        Assert.Equal(Shifted("Hi" & vbCrLf & "you" & ChrW(255), AscW("B") + AscW("5") - 115), File.ReadAllText(TextFile))
         Assert.True(Forms.MainMenu.Visible)
         Assert.False(Forms.EncryptionForm.Visible)
     End Sub
@@ -95,6 +96,9 @@ Public Class FormsTests
     Public Sub EncryptWithoutFileShowsError()
         ClickOnMainMenu(Forms.MainMenu.EncryptButton, "Bob", "5ecret")
         Assert.Equal("ERROR", ClickAndAnswer(Forms.EncryptionForm.EncryptButton))
+        Forms.EncryptionForm.Location.Text = TextFile & ".missing"
+        Assert.Equal("ERROR", ClickAndAnswer(Forms.EncryptionForm.EncryptButton))
+        Assert.False(File.Exists(TextFile & ".missing"))
         Assert.True(Forms.EncryptionForm.Visible)
     End Sub
 
@@ -110,11 +114,12 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub DecryptGivesTheOriginalTextBack()
+    Public Sub DecryptGivesTheOriginalTextOfTheTypedFileBack()
         ClickOnMainMenu(Forms.MainMenu.DecryptButton, "Bob", "5ecret")
-        Choose(Forms.DecryptionForm.DecryptionBrowseDialogue, Shifted("Hi" & vbCrLf & "you", AscW("B") + AscW("5") - 115))
+        File.WriteAllText(TextFile, Shifted("Hi" & vbCrLf & "you" & ChrW(255), AscW("B") + AscW("5") - 115))
+        Forms.DecryptionForm.Location.Text = TextFile
         Assert.Equal("Decryption Status", ClickAndAnswer(Forms.DecryptionForm.DecryptButton))
-        Assert.Equal("Hi" & vbCrLf & "you", File.ReadAllText(TextFile))
+        Assert.Equal("Hi" & vbCrLf & "you" & ChrW(255), File.ReadAllText(TextFile))
         Assert.True(Forms.MainMenu.Visible)
     End Sub
 End Class
