@@ -5,7 +5,7 @@ Public Class DecryptionForm
 
     End Sub
     Dim FileReader As String 'This variable will hold our file.
-    Private Sub DecryptionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub DecryptionForm_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         ConvertCode.Text = Asc(MainMenu.UsernameInput.Text) + Asc(MainMenu.PasswordInput.Text)
     End Sub
 
@@ -15,7 +15,7 @@ Public Class DecryptionForm
         DecryptionBrowseDialogue.ShowDialog()
     End Sub
 
-    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles DecryptionBrowseDialogue.FileOk
+    Private Sub DecryptionBrowseDialogue_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles DecryptionBrowseDialogue.FileOk
         Location.Text = DecryptionBrowseDialogue.FileName.ToString
         FileReader = My.Computer.FileSystem.ReadAllText(Location.Text)
     End Sub

@@ -5,7 +5,7 @@ Public Class EncryptionForm
 
     End Sub
 
-    Private Sub EncryptionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub EncryptionForm_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         ConvertCode.Text = Asc(MainMenu.UsernameInput.Text) + Asc(MainMenu.PasswordInput.Text) 'take ASCII and convert.
     End Sub
 
@@ -15,7 +15,7 @@ Public Class EncryptionForm
         EncryptionBrowseDialogue.ShowDialog()
     End Sub
     Dim FileReader As String 'This variable will hold our file.
-    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles EncryptionBrowseDialogue.FileOk
+    Private Sub EncryptionBrowseDialogue_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles EncryptionBrowseDialogue.FileOk
 
         'reader
         Location.Text = EncryptionBrowseDialogue.FileName.ToString
