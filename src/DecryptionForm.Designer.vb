@@ -24,7 +24,7 @@ Partial Class DecryptionForm
     Private Sub InitializeComponent()
         Me.ConvertCode = New System.Windows.Forms.TextBox
         Me.DecryptButton = New System.Windows.Forms.Button
-        Me.Location = New System.Windows.Forms.TextBox
+        Me.FilePathInput = New System.Windows.Forms.TextBox
         Me.BrowseButton = New System.Windows.Forms.Button
         Me.DecryptionBrowseDialogue = New System.Windows.Forms.OpenFileDialog
         Me.Label1 = New System.Windows.Forms.Label
@@ -47,12 +47,12 @@ Partial Class DecryptionForm
         Me.DecryptButton.Text = "Decrypt"
         Me.DecryptButton.UseVisualStyleBackColor = True
         '
-        'Location
+        'FilePathInput
         '
-        Me.Location.Location = New System.Drawing.Point(113, 36)
-        Me.Location.Name = "Location"
-        Me.Location.Size = New System.Drawing.Size(232, 20)
-        Me.Location.TabIndex = 7
+        Me.FilePathInput.Location = New System.Drawing.Point(113, 36)
+        Me.FilePathInput.Name = "FilePathInput"
+        Me.FilePathInput.Size = New System.Drawing.Size(232, 20)
+        Me.FilePathInput.TabIndex = 7
         '
         'BrowseButton
         '
@@ -85,7 +85,7 @@ Partial Class DecryptionForm
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.ConvertCode)
         Me.Controls.Add(Me.DecryptButton)
-        Me.Controls.Add(Me.Location)
+        Me.Controls.Add(Me.FilePathInput)
         Me.Controls.Add(Me.BrowseButton)
         Me.Name = "DecryptionForm"
         Me.Text = "GaldaTor Encryption Utility [Decryption Menu]"
@@ -95,7 +95,7 @@ Partial Class DecryptionForm
     End Sub
     Friend WithEvents ConvertCode As System.Windows.Forms.TextBox
     Friend WithEvents DecryptButton As System.Windows.Forms.Button
-    Friend WithEvents Location As System.Windows.Forms.TextBox
+    Friend WithEvents FilePathInput As System.Windows.Forms.TextBox
     Friend WithEvents BrowseButton As System.Windows.Forms.Button
     Friend WithEvents DecryptionBrowseDialogue As System.Windows.Forms.OpenFileDialog
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -16,16 +16,16 @@ Public Class DecryptionForm
     End Sub
 
     Private Sub DecryptionBrowseDialogue_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles DecryptionBrowseDialogue.FileOk
-        Location.Text = DecryptionBrowseDialogue.FileName.ToString
-        FileReader = My.Computer.FileSystem.ReadAllText(Location.Text)
+        FilePathInput.Text = DecryptionBrowseDialogue.FileName.ToString
+        FileReader = My.Computer.FileSystem.ReadAllText(FilePathInput.Text)
     End Sub
 
     Private Sub DecryptButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptButton.Click
-        If Location.Text = "" Or Not File.Exists(Location.Text) Then
+        If FilePathInput.Text = "" Or Not File.Exists(FilePathInput.Text) Then
             MsgBox("Please select a file and try again.", MsgBoxStyle.Critical, "ERROR")
             Exit Sub
         End If
-        FileReader = My.Computer.FileSystem.ReadAllText(Location.Text) 'read the file that File Path names, browsed or typed
+        FileReader = My.Computer.FileSystem.ReadAllText(FilePathInput.Text) 'read the file that File Path names, browsed or typed
         'decryption
         Dim Code As Integer
         Code = Val(ConvertCode.Text)
@@ -41,7 +41,7 @@ Public Class DecryptionForm
             Mid(FileReader, A, 1) = OfferLetter 'Change letter in original file
 
         Next A 'Decrypt the next letter
-        My.Computer.FileSystem.WriteAllText(Location.Text, FileReader, False)
+        My.Computer.FileSystem.WriteAllText(FilePathInput.Text, FileReader, False)
         MsgBox("File decrypted sucessfully!", MsgBoxStyle.OkOnly, "Decryption Status")
         Me.Hide()
         MainMenu.Show()

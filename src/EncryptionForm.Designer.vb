@@ -24,7 +24,7 @@ Partial Class EncryptionForm
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
         Me.BrowseButton = New System.Windows.Forms.Button
-        Me.Location = New System.Windows.Forms.TextBox
+        Me.FilePathInput = New System.Windows.Forms.TextBox
         Me.EncryptionBrowseDialogue = New System.Windows.Forms.OpenFileDialog
         Me.EncryptButton = New System.Windows.Forms.Button
         Me.ConvertCode = New System.Windows.Forms.TextBox
@@ -49,12 +49,12 @@ Partial Class EncryptionForm
         Me.BrowseButton.Text = "Browse File"
         Me.BrowseButton.UseVisualStyleBackColor = True
         '
-        'Location
+        'FilePathInput
         '
-        Me.Location.Location = New System.Drawing.Point(113, 36)
-        Me.Location.Name = "Location"
-        Me.Location.Size = New System.Drawing.Size(232, 20)
-        Me.Location.TabIndex = 2
+        Me.FilePathInput.Location = New System.Drawing.Point(113, 36)
+        Me.FilePathInput.Name = "FilePathInput"
+        Me.FilePathInput.Size = New System.Drawing.Size(232, 20)
+        Me.FilePathInput.TabIndex = 2
         '
         'EncryptionBrowseDialogue
         '
@@ -84,7 +84,7 @@ Partial Class EncryptionForm
         Me.ClientSize = New System.Drawing.Size(455, 169)
         Me.Controls.Add(Me.ConvertCode)
         Me.Controls.Add(Me.EncryptButton)
-        Me.Controls.Add(Me.Location)
+        Me.Controls.Add(Me.FilePathInput)
         Me.Controls.Add(Me.BrowseButton)
         Me.Controls.Add(Me.Label1)
         Me.Name = "EncryptionForm"
@@ -95,7 +95,7 @@ Partial Class EncryptionForm
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents BrowseButton As System.Windows.Forms.Button
-    Friend WithEvents Location As System.Windows.Forms.TextBox
+    Friend WithEvents FilePathInput As System.Windows.Forms.TextBox
     Friend WithEvents EncryptionBrowseDialogue As System.Windows.Forms.OpenFileDialog
     Friend WithEvents EncryptButton As System.Windows.Forms.Button
     Friend WithEvents ConvertCode As System.Windows.Forms.TextBox

@@ -18,17 +18,17 @@ Public Class EncryptionForm
     Private Sub EncryptionBrowseDialogue_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles EncryptionBrowseDialogue.FileOk
 
         'reader
-        Location.Text = EncryptionBrowseDialogue.FileName.ToString
-        FileReader = My.Computer.FileSystem.ReadAllText(Location.Text)
+        FilePathInput.Text = EncryptionBrowseDialogue.FileName.ToString
+        FileReader = My.Computer.FileSystem.ReadAllText(FilePathInput.Text)
     End Sub
 
 
     Private Sub EncryptButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncryptButton.Click
-        If Location.Text = "" Or Not File.Exists(Location.Text) Then
+        If FilePathInput.Text = "" Or Not File.Exists(FilePathInput.Text) Then
             MsgBox("Please select a file and try again.", MsgBoxStyle.Critical, "ERROR")
             Exit Sub
         End If
-        FileReader = My.Computer.FileSystem.ReadAllText(Location.Text) 'read the file that File Path names, browsed or typed
+        FileReader = My.Computer.FileSystem.ReadAllText(FilePathInput.Text) 'read the file that File Path names, browsed or typed
         'encyrption
         Dim Code As Integer
         Code = Val(ConvertCode.Text)
@@ -44,7 +44,7 @@ Public Class EncryptionForm
             Mid(FileReader, A, 1) = OfferLetter 'Change letter in original file
 
         Next A 'Encrypt the next letter
-        My.Computer.FileSystem.WriteAllText(Location.Text, FileReader, False)
+        My.Computer.FileSystem.WriteAllText(FilePathInput.Text, FileReader, False)
         MsgBox("File encrypted sucessfully!", MsgBoxStyle.OkOnly, "Encryption Status")
         Me.Hide()
         MainMenu.Show()

@@ -78,14 +78,14 @@ Public Class FormsTests
     Public Sub BrowseFillsFilePath()
         ClickOnMainMenu(Forms.MainMenu.EncryptButton, "user", "pass")
         Choose(Forms.EncryptionForm.EncryptionBrowseDialogue, "text")
-        Assert.Equal(TextFile, Forms.EncryptionForm.Location.Text)
+        Assert.Equal(TextFile, Forms.EncryptionForm.FilePathInput.Text)
     End Sub
 
     <Fact>
     Public Sub EncryptShiftsEveryCharacterOfTheTypedFileAndReturnsToTheMainMenu()
         ClickOnMainMenu(Forms.MainMenu.EncryptButton, "Bob", "5ecret")
         File.WriteAllText(TextFile, "Hi" & vbCrLf & "you" & ChrW(255))
-        Forms.EncryptionForm.Location.Text = TextFile
+        Forms.EncryptionForm.FilePathInput.Text = TextFile
         Assert.Equal("Encryption Status", ClickAndAnswer(Forms.EncryptionForm.EncryptButton))
         Assert.Equal(Shifted("Hi" & vbCrLf & "you" & ChrW(255), AscW("B") + AscW("5") - 115), File.ReadAllText(TextFile))
         Assert.True(Forms.MainMenu.Visible)
@@ -96,7 +96,7 @@ Public Class FormsTests
     Public Sub EncryptWithoutFileShowsError()
         ClickOnMainMenu(Forms.MainMenu.EncryptButton, "Bob", "5ecret")
         Assert.Equal("ERROR", ClickAndAnswer(Forms.EncryptionForm.EncryptButton))
-        Forms.EncryptionForm.Location.Text = TextFile & ".missing"
+        Forms.EncryptionForm.FilePathInput.Text = TextFile & ".missing"
         Assert.Equal("ERROR", ClickAndAnswer(Forms.EncryptionForm.EncryptButton))
         Assert.False(File.Exists(TextFile & ".missing"))
         Assert.True(Forms.EncryptionForm.Visible)
@@ -117,7 +117,7 @@ Public Class FormsTests
     Public Sub DecryptGivesTheOriginalTextOfTheTypedFileBack()
         ClickOnMainMenu(Forms.MainMenu.DecryptButton, "Bob", "5ecret")
         File.WriteAllText(TextFile, Shifted("Hi" & vbCrLf & "you" & ChrW(255), AscW("B") + AscW("5") - 115))
-        Forms.DecryptionForm.Location.Text = TextFile
+        Forms.DecryptionForm.FilePathInput.Text = TextFile
         Assert.Equal("Decryption Status", ClickAndAnswer(Forms.DecryptionForm.DecryptButton))
         Assert.Equal("Hi" & vbCrLf & "you" & ChrW(255), File.ReadAllText(TextFile))
         Assert.True(Forms.MainMenu.Visible)
