@@ -29,16 +29,16 @@ Public Class DecryptionForm
         'decryption
         Dim Code As Integer
         Code = Val(ConvertCode.Text)
-        Dim OfferValue As Integer
+        Dim LetterValue As Integer
         Dim DecVal As Integer
-        Dim OfferLetter As String 'Variables
+        Dim ShiftedLetter As String 'Variables
         Dim A As Integer
         Dim L As Integer = Len(FileReader)
         For A = 1 To L 'Perform decryption on each letter
-            OfferValue = Asc(Mid(FileReader, A, 1)) 'Convert letter to ASCII value
-            DecVal = ((OfferValue + 115 - Code) Mod 256 + 256) Mod 256 'Perform decryption, wrapping round within 0 to 255
-            OfferLetter = Chr(DecVal) 'Convert the number back into a letter
-            Mid(FileReader, A, 1) = OfferLetter 'Change letter in original file
+            LetterValue = Asc(Mid(FileReader, A, 1)) 'Convert letter to ASCII value
+            DecVal = ((LetterValue + 115 - Code) Mod 256 + 256) Mod 256 'Perform decryption, wrapping round within 0 to 255
+            ShiftedLetter = Chr(DecVal) 'Convert the number back into a letter
+            Mid(FileReader, A, 1) = ShiftedLetter 'Change letter in original file
 
         Next A 'Decrypt the next letter
         My.Computer.FileSystem.WriteAllText(FilePathInput.Text, FileReader, False)

@@ -32,16 +32,16 @@ Public Class EncryptionForm
         'encyrption
         Dim Code As Integer
         Code = Val(ConvertCode.Text)
-        Dim offervalue As Integer
+        Dim LetterValue As Integer
         Dim EncVal As Integer
-        Dim OfferLetter As String 'Variables
+        Dim ShiftedLetter As String 'Variables
         Dim A As Integer
         Dim L As Integer = Len(FileReader)
         For A = 1 To L 'Perform encryption on each letter
-            offervalue = Asc(Mid(FileReader, A, 1)) 'Convert letter to ASCII value
-            EncVal = ((Code + offervalue - 115) Mod 256 + 256) Mod 256 'Perform encryption, wrapping round within 0 to 255
-            OfferLetter = Chr(EncVal) 'Convert the number back into a letter
-            Mid(FileReader, A, 1) = OfferLetter 'Change letter in original file
+            LetterValue = Asc(Mid(FileReader, A, 1)) 'Convert letter to ASCII value
+            EncVal = ((Code + LetterValue - 115) Mod 256 + 256) Mod 256 'Perform encryption, wrapping round within 0 to 255
+            ShiftedLetter = Chr(EncVal) 'Convert the number back into a letter
+            Mid(FileReader, A, 1) = ShiftedLetter 'Change letter in original file
 
         Next A 'Encrypt the next letter
         My.Computer.FileSystem.WriteAllText(FilePathInput.Text, FileReader, False)
