@@ -4,7 +4,7 @@ Public Class DecryptionForm
     Sub WriteAllText(ByVal file As String, ByVal text As String, ByVal append As Boolean)
 
     End Sub
-    Dim FileReader As String 'This variable will hold our file.
+    Dim FileText As String 'This variable will hold our file.
     Private Sub DecryptionForm_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         ConvertCode.Text = Asc(MainMenu.UsernameInput.Text) + Asc(MainMenu.PasswordInput.Text)
     End Sub
@@ -17,7 +17,7 @@ Public Class DecryptionForm
 
     Private Sub DecryptionBrowseDialogue_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles DecryptionBrowseDialogue.FileOk
         FilePathInput.Text = DecryptionBrowseDialogue.FileName.ToString
-        FileReader = My.Computer.FileSystem.ReadAllText(FilePathInput.Text)
+        FileText = My.Computer.FileSystem.ReadAllText(FilePathInput.Text)
     End Sub
 
     Private Sub DecryptButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptButton.Click
@@ -25,7 +25,7 @@ Public Class DecryptionForm
             MsgBox("Please select a file and try again.", MsgBoxStyle.Critical, "ERROR")
             Exit Sub
         End If
-        FileReader = My.Computer.FileSystem.ReadAllText(FilePathInput.Text) 'read the file that File Path names, browsed or typed
+        FileText = My.Computer.FileSystem.ReadAllText(FilePathInput.Text) 'read the file that File Path names, browsed or typed
         'decryption
         Dim Code As Integer
         Code = Val(ConvertCode.Text)
@@ -33,15 +33,15 @@ Public Class DecryptionForm
         Dim DecVal As Integer
         Dim ShiftedLetter As String 'Variables
         Dim A As Integer
-        Dim L As Integer = Len(FileReader)
+        Dim L As Integer = Len(FileText)
         For A = 1 To L 'Perform decryption on each letter
-            LetterValue = Asc(Mid(FileReader, A, 1)) 'Convert letter to ASCII value
+            LetterValue = Asc(Mid(FileText, A, 1)) 'Convert letter to ASCII value
             DecVal = ((LetterValue + 115 - Code) Mod 256 + 256) Mod 256 'Perform decryption, wrapping round within 0 to 255
             ShiftedLetter = Chr(DecVal) 'Convert the number back into a letter
-            Mid(FileReader, A, 1) = ShiftedLetter 'Change letter in original file
+            Mid(FileText, A, 1) = ShiftedLetter 'Change letter in original file
 
         Next A 'Decrypt the next letter
-        My.Computer.FileSystem.WriteAllText(FilePathInput.Text, FileReader, False)
+        My.Computer.FileSystem.WriteAllText(FilePathInput.Text, FileText, False)
         MsgBox("File decrypted sucessfully!", MsgBoxStyle.OkOnly, "Decryption Status")
         Me.Hide()
         MainMenu.Show()

@@ -14,12 +14,12 @@ Public Class EncryptionForm
         EncryptionBrowseDialogue.InitialDirectory = "C:"
         EncryptionBrowseDialogue.ShowDialog()
     End Sub
-    Dim FileReader As String 'This variable will hold our file.
+    Dim FileText As String 'This variable will hold our file.
     Private Sub EncryptionBrowseDialogue_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles EncryptionBrowseDialogue.FileOk
 
         'reader
         FilePathInput.Text = EncryptionBrowseDialogue.FileName.ToString
-        FileReader = My.Computer.FileSystem.ReadAllText(FilePathInput.Text)
+        FileText = My.Computer.FileSystem.ReadAllText(FilePathInput.Text)
     End Sub
 
 
@@ -28,7 +28,7 @@ Public Class EncryptionForm
             MsgBox("Please select a file and try again.", MsgBoxStyle.Critical, "ERROR")
             Exit Sub
         End If
-        FileReader = My.Computer.FileSystem.ReadAllText(FilePathInput.Text) 'read the file that File Path names, browsed or typed
+        FileText = My.Computer.FileSystem.ReadAllText(FilePathInput.Text) 'read the file that File Path names, browsed or typed
         'encyrption
         Dim Code As Integer
         Code = Val(ConvertCode.Text)
@@ -36,15 +36,15 @@ Public Class EncryptionForm
         Dim EncVal As Integer
         Dim ShiftedLetter As String 'Variables
         Dim A As Integer
-        Dim L As Integer = Len(FileReader)
+        Dim L As Integer = Len(FileText)
         For A = 1 To L 'Perform encryption on each letter
-            LetterValue = Asc(Mid(FileReader, A, 1)) 'Convert letter to ASCII value
+            LetterValue = Asc(Mid(FileText, A, 1)) 'Convert letter to ASCII value
             EncVal = ((Code + LetterValue - 115) Mod 256 + 256) Mod 256 'Perform encryption, wrapping round within 0 to 255
             ShiftedLetter = Chr(EncVal) 'Convert the number back into a letter
-            Mid(FileReader, A, 1) = ShiftedLetter 'Change letter in original file
+            Mid(FileText, A, 1) = ShiftedLetter 'Change letter in original file
 
         Next A 'Encrypt the next letter
-        My.Computer.FileSystem.WriteAllText(FilePathInput.Text, FileReader, False)
+        My.Computer.FileSystem.WriteAllText(FilePathInput.Text, FileText, False)
         MsgBox("File encrypted sucessfully!", MsgBoxStyle.OkOnly, "Encryption Status")
         Me.Hide()
         MainMenu.Show()
