@@ -16,7 +16,7 @@ Public Class DecryptionForm
     End Sub
 
     Private Sub DecryptionBrowseDialogue_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles DecryptionBrowseDialogue.FileOk
-        FilePathInput.Text = DecryptionBrowseDialogue.FileName.ToString
+        FilePathInput.Text = DecryptionBrowseDialogue.FileName
         FileText = My.Computer.FileSystem.ReadAllText(FilePathInput.Text)
     End Sub
 

@@ -18,7 +18,7 @@ Public Class EncryptionForm
     Private Sub EncryptionBrowseDialogue_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles EncryptionBrowseDialogue.FileOk
 
         'reader
-        FilePathInput.Text = EncryptionBrowseDialogue.FileName.ToString
+        FilePathInput.Text = EncryptionBrowseDialogue.FileName
         FileText = My.Computer.FileSystem.ReadAllText(FilePathInput.Text)
     End Sub
 
